@@ -156,7 +156,7 @@ Public Class FSUB_保存指示画面
                 Me.TXT_付与文字.SelectAll()
                 Return ""
             End If
-            Return System.IO.Path.GetDirectoryName(Me.PRP_元の画像パス) + "\" + W_ファイル名
+            Return System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Me.PRP_元の画像パス), W_ファイル名)
         End If
         If Me.RBTN_保存方法３.Checked Then
             Me.LAB_フォルダ名.Text = Me.LAB_フォルダ名.Text.Trim
@@ -167,7 +167,7 @@ Public Class FSUB_保存指示画面
                 Return W_ファイル名
             End If
             ' The original file name is kept in the other folder.
-            W_ファイル名 = Me.LAB_フォルダ名.Text + "\" + System.IO.Path.GetFileName(Me.PRP_元の画像パス)
+            W_ファイル名 = System.IO.Path.Combine(Me.LAB_フォルダ名.Text, System.IO.Path.GetFileName(Me.PRP_元の画像パス))
         End If
         Return W_ファイル名
     End Function
