@@ -261,21 +261,21 @@ Public Class FSUB_保存指示画面
             End If
             ' A new bitmap is made even when the size is unchanged. A side rounded to 0 makes this
             ' throw, and the Catch below reports it.
-            Dim F_ビットマップサイズ変更 As Bitmap = New Bitmap(Me.PRP_ピクチャーＢＯＸ.Image, WIDTH_X, HEIGHT_Y)
-            Dim EXT As String = IO.Path.GetExtension(Me.PRP_元の画像パス)
-            ' The format follows the original extension, which every save name keeps. Unknown
-            ' extensions are written as JPEG.
-            Select Case EXT.ToUpper
-                Case ".JPG", ".JPEG"
-                    Call CLASS_共通.共通関数_ＪＰＧファイル作成(F_ビットマップサイズ変更, SAVE_NAME)
-                Case ".BMP"
-                    F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Bmp)
-                Case ".PNG"
-                    F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Png)
-                Case Else
-                    F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Jpeg)
-            End Select
-            F_ビットマップサイズ変更.Dispose()
+            Using F_ビットマップサイズ変更 As Bitmap = New Bitmap(Me.PRP_ピクチャーＢＯＸ.Image, WIDTH_X, HEIGHT_Y)
+                Dim EXT As String = IO.Path.GetExtension(Me.PRP_元の画像パス)
+                ' The format follows the original extension, which every save name keeps. Unknown
+                ' extensions are written as JPEG.
+                Select Case EXT.ToUpper
+                    Case ".JPG", ".JPEG"
+                        Call CLASS_共通.共通関数_ＪＰＧファイル作成(F_ビットマップサイズ変更, SAVE_NAME)
+                    Case ".BMP"
+                        F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Bmp)
+                    Case ".PNG"
+                        F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Png)
+                    Case Else
+                        F_ビットマップサイズ変更.Save(SAVE_NAME, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Select
+            End Using
             MessageBox.Show(Me, "保存終了", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show(Me, "保存エラー:" + ex.Message)

@@ -84,7 +84,10 @@ Public Class 未使用_FSUB_フォント選択
 
         'フォントを変更
         Dim 作業用int_インデックス番号 As Integer = CHKLIST_全て.SelectedIndex
+        Dim 作業用_前のフォント As Font = LAB_選択フォント名.Font
         LAB_選択フォント名.Font = New Font(CHKLIST_全て.Items(作業用int_インデックス番号).ToString(), CHKLIST_全て.Font.Size)
+        '前に作ったフォントを解放する(フォームから継いだフォントと、まだ使われているフォントは残す)
+        If 作業用_前のフォント IsNot Me.Font AndAlso 作業用_前のフォント IsNot LAB_選択フォント名.Font Then 作業用_前のフォント.Dispose()
         LAB_選択フォント名.Text = PRP_刻印文字
 
         '親フォームで文字列を変更する
