@@ -24,7 +24,7 @@ Public Class FSUB_保存指示画面
     ''' <summary>
     ''' フォームのロード時処理(保存情報の復元)
     ''' </summary>
-    Private Sub FORM_画像ロード_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FSUB_保存指示画面_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any value other than 0 or 1 selects the folder option.
         Select Case My.Settings.変数_保存方法チェック番号
             Case 0
@@ -95,7 +95,7 @@ Public Class FSUB_保存指示画面
     ''' <summary>
     ''' フォームクローズ(保存情報の設定)
     ''' </summary>
-    Private Sub FORM_画像ロード_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FSUB_保存指示画面_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' This runs on every close, including 中止, so the choices are always remembered.
         If Me.RBTN_保存方法１.Checked Then
             My.Settings.変数_保存方法チェック番号 = 0

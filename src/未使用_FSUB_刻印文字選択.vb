@@ -5,7 +5,7 @@ Public Class 未使用_FSUB_刻印文字選択
     Public Property PRP_選択情報 As String
 #End Region
 
-    Private Sub FSUB_コンボボックスデータ選択_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 未使用_FSUB_刻印文字選択_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' An empty string tells the caller that nothing was chosen, for example after the cancel
         ' button.
         PRP_選択情報 = ""
