@@ -86,9 +86,9 @@ Public Class 未使用_FSUB_刻印文字選択
 
         Finally
 
-            If frmSub_刻印登録.PRP_担当名.Length > 0 Then
+            If frmSub_刻印登録.PRP_刻印文字.Length > 0 Then
                 neWrow = PRP_TBL_刻印文字.NewRow
-                neWrow.Item("刻印文字") = frmSub_刻印登録.PRP_担当名
+                neWrow.Item("刻印文字") = frmSub_刻印登録.PRP_刻印文字
                 PRP_TBL_刻印文字.Rows.Add(neWrow)
                 PRP_TBL_刻印文字.AcceptChanges()
                 FSUB_一覧再表示()
